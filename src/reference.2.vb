@@ -145,6 +145,81 @@ Public Delegate Sub AANDE_Stats_10MinsCompletedEventHandler(ByVal sender As Obje
 <System.CodeDom.Compiler.GeneratedCode("System.Web.Services", "4.8.3752.0")>  _
 Public Delegate Sub AANDE_Stats_NowCompletedEventHandler(ByVal sender As Object, ByVal e As AANDE_Stats_NowCompletedEventArgs)
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
+Public Delegate Sub GetPatDets_NHSnoCompletedEventHandler(ByVal sender As Object, ByVal e As GetPatDets_NHSnoCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
+Public Delegate Sub SearchforPatientsCompletedEventHandler(ByVal sender As Object, ByVal e As SearchforPatientsCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
+Public Delegate Sub SearchforPatientsGWCompletedEventHandler(ByVal sender As Object, ByVal e As SearchforPatientsGWCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
+Public Delegate Sub SearchforPatientsPRCompletedEventHandler(ByVal sender As Object, ByVal e As SearchforPatientsPRCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
+Public Delegate Sub GetPatientAdditionalDemographicsCompletedEventHandler(ByVal sender As Object, ByVal e As GetPatientAdditionalDemographicsCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
+Public Delegate Sub GetPatientNoteLocationsCompletedEventHandler(ByVal sender As Object, ByVal e As GetPatientNoteLocationsCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
+Public Delegate Sub GetPatientDemographicsCompletedEventHandler(ByVal sender As Object, ByVal e As GetPatientDemographicsCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
+Public Delegate Sub SearchforGPCompletedEventHandler(ByVal sender As Object, ByVal e As SearchforGPCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
+Public Delegate Sub GetPatientsCompletedEventHandler(ByVal sender As Object, ByVal e As GetPatientsCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
+Public Delegate Sub TransferPatientDetailsCompletedEventHandler(ByVal sender As Object, ByVal e As TransferPatientDetailsCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
+Public Delegate Sub GetTCIPatientsCompletedEventHandler(ByVal sender As Object, ByVal e As GetTCIPatientsCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
+Public Delegate Sub SearchforPatientsVECompletedEventHandler(ByVal sender As Object, ByVal e As SearchforPatientsVECompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
+Public Delegate Sub Wcp_GetConsSpecsCompletedEventHandler(ByVal sender As Object, ByVal e As Wcp_GetConsSpecsCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
+Public Delegate Sub Wcp_GetSpecsListCompletedEventHandler(ByVal sender As Object, ByVal e As Wcp_GetSpecsListCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
+Public Delegate Sub Wcp_GetCurrent_AEPatientsCompletedEventHandler(ByVal sender As Object, ByVal e As Wcp_GetCurrent_AEPatientsCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
+Public Delegate Sub Wcp_GetCurrentInpatsCompletedEventHandler(ByVal sender As Object, ByVal e As Wcp_GetCurrentInpatsCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
+Public Delegate Sub Wcp_GetCurrent_OutpatientsCompletedEventHandler(ByVal sender As Object, ByVal e As Wcp_GetCurrent_OutpatientsCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
+Public Delegate Sub Wcp_GetDemographicsCompletedEventHandler(ByVal sender As Object, ByVal e As Wcp_GetDemographicsCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
+Public Delegate Sub Wcp_GetDemographics_NewCompletedEventHandler(ByVal sender As Object, ByVal e As Wcp_GetDemographics_NewCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
+Public Delegate Sub Wcp_GetLocationsCompletedEventHandler(ByVal sender As Object, ByVal e As Wcp_GetLocationsCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
+Public Delegate Sub Wcp_GetPatientCompletedEventHandler(ByVal sender As Object, ByVal e As Wcp_GetPatientCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
+Public Delegate Sub Wcp_GetScheduledInpatientsCompletedEventHandler(ByVal sender As Object, ByVal e As Wcp_GetScheduledInpatientsCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
+Public Delegate Sub Wcp_GetScheduledOutpatientsCompletedEventHandler(ByVal sender As Object, ByVal e As Wcp_GetScheduledOutpatientsCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
+Public Delegate Sub Wcp_Pmi_ListCompletedEventHandler(ByVal sender As Object, ByVal e As Wcp_Pmi_ListCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
+Public Delegate Sub Wcp_GetRecent_DischargesCompletedEventHandler(ByVal sender As Object, ByVal e As Wcp_GetRecent_DischargesCompletedEventArgs)
+
 ''' <summary>
 ''' This class and every CompletedEventArgs class below share one shape. A private results array
 ''' is set once by the Friend constructor, and a read-only Result property rethrows the call's
