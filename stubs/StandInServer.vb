@@ -35,11 +35,7 @@ Public Class StandInServer
             Catch ex As System.Exception
                 Return
             End Try
-            Try
-                Me.Answer(context)
-            Catch ex As System.Exception
-                context.Response.StatusCode = 400
-            End Try
+            Me.Answer(context)
             context.Response.Close()
         End While
     End Sub
