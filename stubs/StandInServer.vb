@@ -35,7 +35,13 @@ Public Class StandInServer
             Catch ex As System.Exception
                 Return
             End Try
-            Me.Answer(context)
+            Try
+                Me.Answer(context)
+            Catch ex As System.Exception
+                ' A request that is not a SOAP envelope, such as a browser's GET, is refused and
+                ' the server keeps serving.
+                context.Response.StatusCode = 400
+            End Try
             context.Response.Close()
         End While
     End Sub
