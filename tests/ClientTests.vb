@@ -5,7 +5,7 @@ Imports Xunit
 
 Public Class ClientTests
     
-    ''' <summary>J1: the address comes from the settings, and default credentials follow it until the caller sets them.</summary>
+    ''' <summary>The address comes from the settings, and default credentials follow it until the caller sets them.</summary>
     <Fact>
     Public Sub TakesTheSettingsAddressAndItsDefaultCredentials()
         Dim client As New IMyrddinWSservice()

@@ -30,6 +30,10 @@ Public Class StandInFixture
     End Sub
 End Class
 
+''' <summary>
+''' Each test calls every operation of one group, and checks that it sends its name and each
+''' parameter in order.
+''' </summary>
 Public Class OperationTests
     Implements IClassFixture(Of StandInFixture)
     
@@ -39,7 +43,6 @@ Public Class OperationTests
         Me.standIn = standIn
     End Sub
     
-    ''' <summary>J2: every operation of the group sends its name and each parameter in order.</summary>
     <Fact>
     Public Sub LooksUpOnePatient()
         Dim client As IMyrddinWSservice = Me.standIn.Client()
@@ -49,7 +52,6 @@ Public Class OperationTests
         Assert.Equal("CISS_GetPatDets_Caseno(Caseno=v4)", client.CISS_GetPatDets_Caseno("v4"))
     End Sub
     
-    ''' <summary>J3: every operation of the group sends its name and each parameter in order.</summary>
     <Fact>
     Public Sub SearchesForPatients()
         Dim client As IMyrddinWSservice = Me.standIn.Client()
@@ -60,7 +62,6 @@ Public Class OperationTests
         Assert.Equal("GetPatients(GetPatientsRequestPayLoad=v5)", client.GetPatients("v5"))
     End Sub
     
-    ''' <summary>J4: every operation of the group sends its name and each parameter in order.</summary>
     <Fact>
     Public Sub ReadsAPatientsRecord()
         Dim client As IMyrddinWSservice = Me.standIn.Client()
@@ -72,7 +73,6 @@ Public Class OperationTests
         Assert.Equal("GetOutpatientAppointments(GetOutPatientAppointmentsRequestPayload=v6)", client.GetOutpatientAppointments("v6"))
     End Sub
     
-    ''' <summary>J5: every operation of the group sends its name and each parameter in order.</summary>
     <Fact>
     Public Sub FindsGPs()
         Dim client As IMyrddinWSservice = Me.standIn.Client()
@@ -82,7 +82,6 @@ Public Class OperationTests
         Assert.Equal("SearchforGP(SearchForGPRequestPayload=v4)", client.SearchforGP("v4"))
     End Sub
     
-    ''' <summary>J6: every operation of the group sends its name and each parameter in order.</summary>
     <Fact>
     Public Sub ReadsClinicsAndWaitingLists()
         Dim client As IMyrddinWSservice = Me.standIn.Client()
@@ -95,7 +94,6 @@ Public Class OperationTests
         Assert.Equal("GetTCIPatients(GetTCPPatientsPayload=v7)", client.GetTCIPatients("v7"))
     End Sub
     
-    ''' <summary>J7: every operation of the group sends its name and each parameter in order.</summary>
     <Fact>
     Public Sub ChangesAdmissionsAndDischarges()
         Dim client As IMyrddinWSservice = Me.standIn.Client()
@@ -106,14 +104,12 @@ Public Class OperationTests
         Assert.Equal("DeletePatientDischarge(GetDeletePatientDischargePayload=v5)", client.DeletePatientDischarge("v5"))
     End Sub
     
-    ''' <summary>J8: every operation of the group sends its name and each parameter in order.</summary>
     <Fact>
     Public Sub SendsARawRequest()
         Dim client As IMyrddinWSservice = Me.standIn.Client()
         Assert.Equal("DBM(RQ=v1)", client.DBM("v1"))
     End Sub
     
-    ''' <summary>J9: every operation of the group sends its name and each parameter in order.</summary>
     <Fact>
     Public Sub ReadsWardAndClinicPortalLists()
         Dim client As IMyrddinWSservice = Me.standIn.Client()
@@ -132,14 +128,12 @@ Public Class OperationTests
         Assert.Equal("Wcp_GetRecent_Discharges(Recent_DischargesRequestPayload=v12)", client.Wcp_GetRecent_Discharges("v12"))
     End Sub
     
-    ''' <summary>J10: every operation of the group sends its name and each parameter in order.</summary>
     <Fact>
     Public Sub ReadsAPatientsTreatments()
         Dim client As IMyrddinWSservice = Me.standIn.Client()
         Assert.Equal("CCC_GetTreatments(GetPatientAdmissionsRequestPayload=v1)", client.CCC_GetTreatments("v1"))
     End Sub
     
-    ''' <summary>J11: every operation of the group sends its name and each parameter in order.</summary>
     <Fact>
     Public Sub LooksUpCaseNoteTracking()
         Dim client As IMyrddinWSservice = Me.standIn.Client()
@@ -156,7 +150,6 @@ Public Class OperationTests
         Assert.Equal("CNT_GetMaxType(Caseno=v20, BaseLoc=v21, Hospital=v22, NoteType=v23, Temporary=v24, UserName=v25)", client.CNT_GetMaxType("v20", "v21", "v22", "v23", "v24", "v25"))
     End Sub
     
-    ''' <summary>J12: every operation of the group sends its name and each parameter in order.</summary>
     <Fact>
     Public Sub MovesCaseNotes()
         Dim client As IMyrddinWSservice = Me.standIn.Client()
@@ -168,7 +161,6 @@ Public Class OperationTests
         Assert.Equal("CNT_ReceiveNotes(Caseno=v43, BaseLoc=v44, VolumeID=v45, Loc=v46, hospital=v47, Holder=v48, NOTES=v49, UserName=v50)", client.CNT_ReceiveNotes("v43", "v44", "v45", "v46", "v47", "v48", "v49", "v50"))
     End Sub
     
-    ''' <summary>J13: every operation of the group sends its name and each parameter in order.</summary>
     <Fact>
     Public Sub ReadsAAndEStatistics()
         Dim client As IMyrddinWSservice = Me.standIn.Client()
@@ -177,7 +169,7 @@ Public Class OperationTests
         Assert.Equal("AANDE_Stats_Now(Age=v8)", client.AANDE_Stats_Now("v8"))
     End Sub
     
-    ''' <summary>J14: an asynchronous call raises its own Completed event with the reply and the caller's state.</summary>
+    ''' <summary>An asynchronous call raises its own Completed event with the reply and the caller's state.</summary>
     <Fact>
     Public Sub RaisesCompletedWithTheReplyAndUserState()
         Dim client As IMyrddinWSservice = Me.standIn.Client()
